@@ -12,6 +12,7 @@ Public Class SimulatorFixture
         Dim Exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Simulator.exe")
         Simulator = Process.Start(New ProcessStartInfo("mono", """" + Exe + """ """ + Scene + """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Simulator.StandardOutput.ReadLine()     'bereit
+        Simulator.StandardOutput.ReadToEndAsync()   'liest die Protokollzeilen weg, damit die Pipe nicht volllaeuft
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
